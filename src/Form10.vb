@@ -1,0 +1,8 @@
+Public Class Form10
+
+    Private Sub ZpětToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZpětToolStripMenuItem.Click
+        Me.Close()
+        ' Form2 is the default instance, so the same overview window reappears.
+        Form2.Show()
+    End Sub
+End Class

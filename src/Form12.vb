@@ -1,0 +1,10 @@
+''' <summary>
+''' The picture is taller than the window, so AutoScroll provides scrolling.
+''' </summary>
+Public Class Form12
+
+    Private Sub ZpětToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZpětToolStripMenuItem.Click
+        Me.Close()
+        Form2.Show()
+    End Sub
+End Class
