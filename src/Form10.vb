@@ -5,4 +5,9 @@ Public Class Form10
         ' Form2 is the default instance, so the same overview window reappears.
         Form2.Show()
     End Sub
+
+    Private Sub Form10_closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.FormClosed
+        ' Closing from the title bar also brings back the overview, which is hidden.
+        Form2.Show()
+    End Sub
 End Class

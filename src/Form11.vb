@@ -6,4 +6,8 @@ Public Class Form11
         Form2.Show()
     End Sub
 
+    Private Sub Form11_closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.FormClosed
+        ' Closing from the title bar also brings back the overview, which is hidden.
+        Form2.Show()
+    End Sub
 End Class

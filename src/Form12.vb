@@ -7,4 +7,9 @@ Public Class Form12
         Me.Close()
         Form2.Show()
     End Sub
+
+    Private Sub Form12_closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.FormClosed
+        ' Closing from the title bar also brings back the overview, which is hidden.
+        Form2.Show()
+    End Sub
 End Class

@@ -4,4 +4,9 @@ Public Class form9
         Close()
         Form2.Show()
     End Sub
+
+    Private Sub form9_closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.FormClosed
+        ' Closing from the title bar also brings back the overview, which is hidden.
+        Form2.Show()
+    End Sub
 End Class

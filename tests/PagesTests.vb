@@ -19,6 +19,10 @@ Public Class PagesTests
             page.MainMenuStrip.Items("ZpětToolStripMenuItem").PerformClick()
             Assert.True(page.IsDisposed)
             Assert.True(overview.Visible)
+
+            buttons(i).PerformClick()
+            pages(i)().Close()
+            Assert.True(overview.Visible)
         Next
     End Sub
 End Class
