@@ -15,6 +15,17 @@ Public Class Form16
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         a = CSng(CStr(Int(Rnd() * 19) + 1))
         Label8.Text = a
+        ' Clears the previous verdicts and results, which belong to the old edge.
+        TextBox1.ForeColor = Color.Black
+        TextBox2.ForeColor = Color.Black
+        TextBox3.ForeColor = Color.Black
+        TextBox4.ForeColor = Color.Black
+        TextBox5.ForeColor = Color.Black
+        TextBox6.Text = ""
+        TextBox7.Text = ""
+        TextBox8.Text = ""
+        TextBox9.Text = ""
+        TextBox10.Text = ""
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click

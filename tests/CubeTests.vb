@@ -35,6 +35,9 @@ Public Class CubeTests
             Assert.Equal("0", fields(i).Text)
         Next
         Assert.Equal(Color.Green, cube.TextBox5.ForeColor)
+
+        cube.Button2.PerformClick()
+        Assert.All(fields, Sub(f) Assert.Equal(Color.Black, f.ForeColor))
     End Sub
 
     <Fact>
@@ -50,6 +53,8 @@ Public Class CubeTests
         cube.Button4.PerformClick()
         Assert.Equal({edge ^ 2, edge ^ 2, edge ^ 2, 6 * edge ^ 2, edge ^ 3},
                      {cube.TextBox6, cube.TextBox7, cube.TextBox8, cube.TextBox9, cube.TextBox10}.Select(Function(t) CDbl(t.Text)))
+        cube.Button2.PerformClick()
+        Assert.All({cube.TextBox6, cube.TextBox7, cube.TextBox8, cube.TextBox9, cube.TextBox10}, Sub(t) Assert.Equal("", t.Text))
     End Sub
 
     <Fact>
