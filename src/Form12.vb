@@ -1,5 +1,5 @@
 ''' <summary>
-''' The picture is taller than the window, so AutoScroll provides scrolling.
+''' The picture is wider than the window, so AutoScroll provides scrolling.
 ''' </summary>
 Public Class Form12
 

@@ -104,7 +104,7 @@ Partial Class Form21
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(348, 13)
         Me.Label1.TabIndex = 6
-        Me.Label1.Text = "Najdi a klikni myší na geometrický úvar odpovídající příslušnému vzorci"
+        Me.Label1.Text = "Najdi a klikni myší na geometrický útvar odpovídající příslušnému vzorci"
         '
         'Label3
         '
