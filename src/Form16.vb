@@ -8,12 +8,12 @@ Public Class Form16
     Private Sub Form16_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Int(Rnd() * 19) + 1 gives a whole edge from 1 to 19 cm. For example, 5 gives faces of
         ' 25, a surface of 150 and a volume of 125.
-        a = CSng(CStr(Int(Rnd() * 19) + 1))
+        a = Int(Rnd() * 19) + 1
         Label8.Text = a
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        a = CSng(CStr(Int(Rnd() * 19) + 1))
+        a = Int(Rnd() * 19) + 1
         Label8.Text = a
         ' Clears the previous verdicts and results, which belong to the old edge.
         TextBox1.ForeColor = Color.Black
