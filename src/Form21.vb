@@ -83,15 +83,13 @@ Public Class Form21
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim i As Integer
 
-        Dim z As Object
         Randomize()
 
         ' Rnd returns a value in [0, 1), so with 12 items i ranges 0 to 11; e.g. 0.95 gives
         ' Int(11.4) = 11. An empty list would give 0 and Item(0) would throw.
         i = Int(ListBox1.Items.Count * Rnd())
-        z = ListBox1.Items.Item(i)
 
-        Label2.Text = z
+        Label2.Text = ListBox1.Items.Item(i)
         ' Clears the previous verdict so it is not read as the answer to the new formula.
         Label3.Text = ""
 
